@@ -178,7 +178,7 @@ Partial Public Class Form1
         My.Settings.Save()
     End Sub
 
-    Private Sub GenişEkranToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenişEkranToolStripMenuItem.Click
+    Private Sub GenişEkranToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenişEkranToolStripMenuItem.Click, PictureBox2.Click
         If Player.Dock = DockStyle.None Then
             Player.Dock = DockStyle.Fill
             Player.BringToFront()
@@ -193,12 +193,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TvRehberiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TvRehberiToolStripMenuItem.Click
+    Private Sub TvRehberiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TvRehberiToolStripMenuItem.Click, PictureBox5.Click
         WebBrowser1.Dock = DockStyle.Fill
         WebBrowser1.Navigate("http://www.haberbaz.com/tv_main.asp")
     End Sub
 
-    Private Sub YayınıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YayınıToolStripMenuItem.Click
+    Private Sub YayınıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YayınıToolStripMenuItem.Click, PictureBox3.Click
         save.durdur()
         Label1.Visible = False
         Label2.Visible = False
@@ -255,14 +255,14 @@ Partial Public Class Form1
                     MsgBox("Kayıt dizini seçilmedi")
                     Exit Sub
                 End If
-                output = My.Settings.ykayit + "\" + ListView1.Items(secilen).Text.Trim.Replace(" ", "") + ".flv"
-                Label1.Text = ListView1.Items(secilen).Text
-                ProgressBar1.Visible = True
-                ProgressBar1.MarqueeAnimationSpeed = 100
-                Timer2.Start()
-                PictureBox6.Visible = True
-                BackgroundWorker1.RunWorkerAsync()
             End If
+            output = My.Settings.ykayit + "\" + ListView1.Items(secilen).Text.Trim.Replace(" ", "") + ".flv"
+            Label1.Text = ListView1.Items(secilen).Text
+            ProgressBar1.Visible = True
+            ProgressBar1.MarqueeAnimationSpeed = 100
+            Timer2.Start()
+            PictureBox6.Visible = True
+            BackgroundWorker1.RunWorkerAsync()
         Else
 
         End If
@@ -349,7 +349,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub FavorilereEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavEkle.Click
+    Private Sub FavorilereEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavEkle.Click, PictureBox4.Click
         If Not Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm") Then
             Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm")
         End If
@@ -400,7 +400,7 @@ Partial Public Class Form1
         list.Getir("oyun.dat")
     End Sub
 
-    Private Sub WC_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+    Private Sub WC_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WC.DownloadFileCompleted
 
         If dsay < dwn.Count Then
             dsay += 1
@@ -436,7 +436,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub WC_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
+    Private Sub WC_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WC.DownloadProgressChanged
 
 
     End Sub
@@ -451,7 +451,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ManuelGüncellemeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ManuelGüncellemeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManuelGüncellemeToolStripMenuItem.Click
 
         WebBrowser1.Visible = False
 
@@ -527,6 +527,195 @@ Partial Public Class Form1
             sayac = 0
         Next
         w.Close()
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        server = My.Settings.server
+        ListView1.Font = My.Settings.font
+        ListView1.ForeColor = My.Settings.renk
+        If My.Settings.liste Then ListView1.View = View.Details
+        PictureBox1.ImageLocation = My.Settings.resim
+        If File.Exists("guncel.dat") Then
+            For Each satir As String In File.ReadAllLines("guncel.dat")
+                upd2.Add(satir.Trim)
+            Next
+        End If
+        Dim satirlar As IEnumerable = upd2
+        If bak(server & "guncel.dat") Then satirlar = WC.DownloadString(server & "guncel.dat").Split(vbLf)
+        For Each satir As String In satirlar
+            If satir.Trim = "" Then Continue For
+            upd.Add(satir.Trim)
+            If Not upd2.Cast(Of String).Contains(satir.Trim) Then dwn.Add(satir.Split(" ")(0))
+        Next
+        If dwn.Count > 0 Then
+            dsay = 1
+            WC.DownloadFileAsync(New Uri(server & dwn(1)), dwn(1))
+        Else
+            WC_DownloadFileCompleted(WC, Nothing)
+        End If
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        If ComboBox1.SelectedItem = "TV" Then
+            tvicon = True
+            list.Getir("tv.dat")
+        ElseIf ComboBox1.SelectedItem = "RADYO" Then
+            list.Getir("radyo.dat")
+        ElseIf ComboBox1.SelectedItem = "FAVORİLER" Then
+            fav = True
+            list.Getir("fav.dat")
+        ElseIf ComboBox1.SelectedItem = "OYUNLAR" Then
+            list.Getir("oyun.dat")
+        End If
+    End Sub
+
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        PictureBox1.Visible = False
+        Dim adres As String = ListView2.Items(ListView1.SelectedIndices.Item(0)).Text.Trim
+        If oyun Or adres.Contains("*") Or adres.Contains("streamer=") Then
+            Player.Ctlcontrols.stop()
+            WebBrowser2.Visible = True
+            p7.Visible = True
+            WebBrowser2.Navigate(adres.Replace("*", ""))
+        Else
+            WebBrowser2.Visible = False
+            Player.URL = adres
+        End If
+    End Sub
+
+    Private Sub WebBrowser2_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser2.DocumentCompleted
+        p7.Visible = False
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If TextBox1.Text = "" Then Exit Sub
+        For Each it As ListViewItem In ListView1.Items
+            If it.Text.ToLower.Contains(TextBox1.Text.ToLower) Then
+                it.Selected = True
+                it.EnsureVisible()
+                Exit Sub
+            End If
+        Next
+        MsgBox("Kanal bulunamadı")
+    End Sub
+
+    Private Sub OtomatikGözAtmaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtomatikGözAtmaToolStripMenuItem.Click
+        Timer1.Start()
+    End Sub
+
+    Private Sub OtomatikGözAtmaDurdurToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtomatikGözAtmaDurdurToolStripMenuItem.Click
+        Timer1.Stop()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If ListView1.Items.Count = 0 Then Exit Sub
+        If tara >= ListView1.Items.Count Then tara = 0
+        ListView1.Items(tara).Selected = True
+        ListView1.Items(tara).EnsureVisible()
+        tara += 1
+    End Sub
+
+    Private Sub UrlAçToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UrlAçToolStripMenuItem.Click
+        Dim adres As String = InputBox("Url", "Url Aç")
+        If adres <> "" Then Player.URL = adres
+    End Sub
+
+    Private Sub MediaAçToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MediaAçToolStripMenuItem.Click
+        ofd.Filter = "Medya Dosyaları|*.mp3;*.mp4;*.avi;*.wmv;*.wma;*.wav;*.flv;*.mkv|Tümü (*.*)|*.*"
+        If ofd.ShowDialog() = DialogResult.OK Then Player.URL = ofd.FileName
+    End Sub
+
+    Private Sub AçılışResmiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AçılışResmiToolStripMenuItem.Click
+        ofd.Filter = "Resimler|*.jpg;*.jpeg;*.png;*.bmp;*.gif|Tümü (*.*)|*.*"
+        If ofd.ShowDialog() = DialogResult.OK Then
+            PictureBox1.ImageLocation = ofd.FileName
+            My.Settings.resim = ofd.FileName
+            My.Settings.Save()
+        End If
+    End Sub
+
+    Private Sub VarsayılanAçılışResmiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VarsayılanAçılışResmiToolStripMenuItem.Click
+        PictureBox1.ImageLocation = ""
+        My.Settings.resim = ""
+        My.Settings.Save()
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click, Me.Click
+        PictureBox1.Visible = False
+    End Sub
+
+    Private Sub CanlıTvToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanlıTvToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.None
+        WebBrowser2.Visible = False
+    End Sub
+
+    Private Sub TarayıcıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarayıcıToolStripMenuItem.Click
+        WebBrowser1.Visible = True
+        WebBrowser1.Dock = DockStyle.Fill
+    End Sub
+
+    Private Sub pencere()
+        TarayıcıToolStripMenuItem_Click(Nothing, Nothing)
+        WebBrowser1.Navigate("http://blog1.example/")
+    End Sub
+
+    Private Sub TeletextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeletextToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://www.trt.net.tr/teletext/")
+    End Sub
+
+    Private Sub YoutubeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YoutubeToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://www.youtube.com/")
+    End Sub
+
+    Private Sub YotubeMp3ÇeviriciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YotubeMp3ÇeviriciToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://www.youtube-mp3.org/")
+    End Sub
+
+    Private Sub FacebookVideoDownloaderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FacebookVideoDownloaderToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://www.fbdown.net/")
+    End Sub
+
+    Private Sub DilÇevirisiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DilÇevirisiToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://translate.google.com/")
+    End Sub
+
+    Private Sub AngryBirdsRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AngryBirdsRioToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://oyun.example/angrybirdsrio.swf")
+    End Sub
+
+    Private Sub MarioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarioToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://oyun.example/mario.swf")
+    End Sub
+
+    Private Sub ÖlümMaçıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖlümMaçıToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://oyun.example/olummaci.swf")
+    End Sub
+
+    Private Sub SnowboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnowboardToolStripMenuItem.Click
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Navigate("http://oyun.example/snowboard.swf")
+    End Sub
+
+    Private Sub FacebookSayfamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FacebookSayfamToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://facebook.example/tvm")
+    End Sub
+
+    Private Sub BeğenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeğenToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://facebook.example/tvm/begen")
+    End Sub
+
+    Private Sub ÇıkışToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÇıkışToolStripMenuItem.Click
+        save.durdur()
+        Me.Close()
     End Sub
 
 End Class

@@ -100,6 +100,11 @@ Partial Public Class Form1
     Dim klist As New Collection
     Dim cname As New Collection
     Public ka As String
+    Public tvicon As Boolean
+    Public fav As Boolean
+    Public oyun As Boolean
+    Public yayin As String
+    Public output As String
 
     ''' <summary>
     ''' Field initializers such as WC and list run before InitializeComponent. The control fields
