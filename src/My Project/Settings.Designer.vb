@@ -1,8 +1,8 @@
 Namespace My
     Partial Friend NotInheritable Class MySettings
-        Inherits Global.System.Configuration.ApplicationSettingsBase
+        Inherits ApplicationSettingsBase
 
-        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+        Private Shared defaultInstance As MySettings = CType(ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
 
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
@@ -12,13 +12,13 @@ Namespace My
 
         ' Mono's settings provider writes a setting that still holds its default value as empty
         ' text, which then loads as False, no font and no colour: every value is saved as set.
-        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
-            For Each deger As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each deger As SettingsPropertyValue In PropertyValues
                 deger.PropertyValue = deger.PropertyValue
             Next
         End Sub
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        <UserScopedSetting(), DefaultSettingValue("False")> _
         Public Property liste() As Boolean
             Get
                 Return CType(Me("liste"), Boolean)
@@ -28,7 +28,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        <UserScopedSetting(), DefaultSettingValue("False")> _
         Public Property yliste() As Boolean
             Get
                 Return CType(Me("yliste"), Boolean)
@@ -38,27 +38,27 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Verdana, 9pt")> _
-        Public Property font() As Global.System.Drawing.Font
+        <UserScopedSetting(), DefaultSettingValue("Verdana, 9pt")> _
+        Public Property font() As Font
             Get
-                Return CType(Me("font"), Global.System.Drawing.Font)
+                Return CType(Me("font"), Font)
             End Get
-            Set(ByVal value As Global.System.Drawing.Font)
+            Set(ByVal value As Font)
                 Me("font") = value
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("White")> _
-        Public Property renk() As Global.System.Drawing.Color
+        <UserScopedSetting(), DefaultSettingValue("White")> _
+        Public Property renk() As Color
             Get
-                Return CType(Me("renk"), Global.System.Drawing.Color)
+                Return CType(Me("renk"), Color)
             End Get
-            Set(ByVal value As Global.System.Drawing.Color)
+            Set(ByVal value As Color)
                 Me("renk") = value
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        <UserScopedSetting(), DefaultSettingValue("")> _
         Public Property ykayit() As String
             Get
                 Return CType(Me("ykayit"), String)
@@ -68,7 +68,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        <UserScopedSetting(), DefaultSettingValue("")> _
         Public Property resim() As String
             Get
                 Return CType(Me("resim"), String)
@@ -78,7 +78,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://channels.example/kanal2/")> _
+        <ApplicationScopedSetting(), DefaultSettingValue("http://channels.example/kanal2/")> _
         Public ReadOnly Property server() As String
             Get
                 Return CType(Me("server"), String)
@@ -88,9 +88,9 @@ Namespace My
 End Namespace
 
 Namespace My
-    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    <Global.Microsoft.VisualBasic.HideModuleName()> _
     Friend Module MySettingsProperty
-        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        <ComponentModel.Design.HelpKeyword("My.Settings")> _
         Friend ReadOnly Property Settings() As Global.WindowsApplication1.My.MySettings
             Get
                 Return Global.WindowsApplication1.My.MySettings.Default
