@@ -650,6 +650,15 @@ Partial Public Class Form1
         WebBrowser2.Visible = False
     End Sub
 
+    ' Mono gives an undocked control back its bounds but leaves its window where it was docked:
+    ' moving it away and back moves the window too.
+    Private Sub Dock_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Player.DockChanged, WebBrowser1.DockChanged, WebBrowser2.DockChanged
+        If sender.Dock <> DockStyle.None Then Exit Sub
+        Dim yer As Rectangle = sender.Bounds
+        sender.Bounds = Rectangle.Empty
+        sender.Bounds = yer
+    End Sub
+
     Private Sub TarayıcıToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarayıcıToolStripMenuItem.Click
         WebBrowser1.Visible = True
         WebBrowser1.Dock = DockStyle.Fill
