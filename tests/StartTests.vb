@@ -6,16 +6,24 @@ Public Class StartTests
         Global.WindowsApplication1.My.MySettings.Default("server") = Sunucu
         Dim program As Task = Basla(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
         Dim f As Form1 = Nothing
-        Do Until f IsNot Nothing AndAlso CBool(f.Invoke(Function() Not f.Label3.Visible))
-            f = Application.OpenForms.OfType(Of Form1).FirstOrDefault()
+        Dim son As Date = Now.AddSeconds(20)
+        Do Until Now > son OrElse (f IsNot Nothing AndAlso f.IsHandleCreated AndAlso CBool(f.Invoke(Function() Not f.Label3.Visible)))
+            Try
+                f = Application.OpenForms.OfType(Of Form1).FirstOrDefault()
+            Catch ex As InvalidOperationException
+            End Try
         Loop
+        Dim menuler, secenekler, kanallar As IEnumerable(Of String)
         f.Invoke(Sub()
-                     Assert.Equal({"Program", "Canlı Tv", "Tarayıcı", "Programlar", "Kameralar", "Oyunlar", "Görünüm", "Bağlantılar"}, f.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(m) m.Text))
-                     Assert.Equal({"TV", "RADYO", "FAVORİLER", "OYUNLAR"}, f.ComboBox1.Items.Cast(Of String))
-                     Assert.Equal({"TRT 1", "Haber Sayfası", "Flash Kanal", "Show Tv"}, Adlar(f.ListView1))
+                     menuler = f.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(m) m.Text).ToArray()
+                     secenekler = f.ComboBox1.Items.Cast(Of String).ToArray()
+                     kanallar = Adlar(f.ListView1)
                      f.ÇıkışToolStripMenuItem.PerformClick()
                  End Sub)
         Assert.True(program.Wait(20000))
+        Assert.Equal({"Program", "Canlı Tv", "Tarayıcı", "Programlar", "Kameralar", "Oyunlar", "Görünüm", "Bağlantılar"}, menuler)
+        Assert.Equal({"TV", "RADYO", "FAVORİLER", "OYUNLAR"}, secenekler)
+        Assert.Equal({"TRT 1", "Haber Sayfası", "Flash Kanal", "Show Tv"}, kanallar)
         Assert.Equal(sunucudaki, File.ReadAllLines("guncel.dat"))
         Assert.Equal({"./guncel.dat", "./tv.dat"}, Directory.GetFiles(".").OrderBy(Function(d) d))
     End Sub
