@@ -235,12 +235,16 @@ Partial Public Class Form1
                 yayin = yayinadres
                 If yayin.Contains(".asx") Then
                     yayin = asx(yayin).trim
+                    If yayin = "" Then
+                        MsgBox("Yayın adresi alınamadı")
+                        Exit Sub
+                    End If
                 End If
             Else
                 videortmp = True
                 Dim server As MatchCollection
                 Dim file As MatchCollection
-                server = Regex.Matches(yayinadres, "streamer=(.+?)&", RegexOptions.Singleline)
+                server = Regex.Matches(yayinadres, "streamer=(.+?)(&|$)", RegexOptions.Singleline)
                 file = Regex.Matches(yayinadres, "file=(.+?)&", RegexOptions.Singleline)
                 If file.Count = 0 Then
                     Dim nes As String() = yayinadres.Split("=")
@@ -280,6 +284,7 @@ Partial Public Class Form1
     End Sub
     Private Function asx(ByVal url As String)
         On Error Resume Next
+        asx = ""
         Dim url2 As String
         url2 = url
         Dim regx1 As MatchCollection
@@ -405,6 +410,7 @@ Partial Public Class Form1
         If dsay < dwn.Count Then
             dsay += 1
             WC.DownloadFileAsync(New Uri(server & dwn(dsay)), dwn(dsay))
+            Exit Sub
         End If
 
         Dim fs1 As New FileStream("guncel.dat", FileMode.Create)
@@ -478,31 +484,34 @@ Partial Public Class Form1
                 Dim fs As New FileStream(ofd.FileName, FileMode.Open)
                 Dim sr As New StreamReader(fs, System.Text.Encoding.GetEncoding(28599))
                 Dim sayac As Integer
-                While sr.Peek() <> -1
-                    lines = sr.ReadLine
+                Try
+                    While sr.Peek() <> -1
+                        lines = sr.ReadLine
 
-                    lines = sifre.sifrecoz(lines, "GUNCELLEME_ANAHTARI")
-                    If lines.Contains(".dat") Then
-                        ka = lines
-                        sayac = 1
-                    Else
-                        Dim hedef As String = uygulamaYolu(ka)
-                        If hedef IsNot Nothing Then
-                            Dim fs1 As New FileStream(hedef, FileMode.Append)
-                            Dim w As New StreamWriter(fs1, System.Text.Encoding.GetEncoding(28599))
-                            If sayac = 0 Then
-                                w.Write(Chr(13) + Chr(10))
+                        lines = sifre.sifrecoz(lines, "GUNCELLEME_ANAHTARI")
+                        If lines.Contains(".dat") Then
+                            ka = lines
+                            sayac = 1
+                        Else
+                            Dim hedef As String = uygulamaYolu(ka)
+                            If hedef IsNot Nothing Then
+                                Dim fs1 As New FileStream(hedef, FileMode.Append)
+                                Dim w As New StreamWriter(fs1, System.Text.Encoding.GetEncoding(28599))
+                                If sayac = 0 Then
+                                    w.Write(Chr(13) + Chr(10))
+                                End If
+                                w.Write(lines)
+                                sayac = 0
+                                w.Close()
                             End If
-                            w.Write(lines)
-                            sayac = 0
-                            w.Close()
                         End If
-                    End If
 
 
 
-                End While
-                sr.Close()
+                    End While
+                Finally
+                    sr.Close()
+                End Try
                 MsgBox("Yeni kanal listesi yüklendi")
             End If
         End If

@@ -34,7 +34,7 @@ Public Class RecordTests
     <Fact>
     Public Sub KayitDallari()
         Dim klasor As String = YeniKlasor()
-        ListeYaz("tv.dat", "Sayfa", "*http://sayfa.example/", "Hls", "http://hls.example/a.m3u8", "Flash Kanal", "http://p.example/p.swf?streamer=rtmp://localhost:1/live&file=kanal&")
+        ListeYaz("tv.dat", "Sayfa", "*http://sayfa.example/", "Hls", "http://hls.example/a.m3u8", "Flash Kanal", "http://p.example/p.swf?streamer=rtmp://localhost:1/live&file=kanal&", "Asx", "file:///yok/a.asx", "Son", "http://p.example/p.swf?file=kanal&streamer=rtmp://localhost:1/son")
         Global.WindowsApplication1.My.MySettings.Default.ykayit = ""
         FormIle("file:///yok/", Sub(f)
                                   Kaydet(f, 0)
@@ -47,6 +47,11 @@ Public Class RecordTests
                                   Kaydet(f, 2)
                                   Assert.Equal("rtmp://localhost:1/live/kanal", f.yayin)
                                   Assert.Equal(klasor & "\FlashKanal.flv", f.output)
+                                  Bekle(Function() Not f.BackgroundWorker1.IsBusy)
+                                  Kaydet(f, 3)
+                                  Assert.True(Diyaloglar.Last = "Yayın adresi alınamadı" And Not f.BackgroundWorker1.IsBusy)
+                                  Kaydet(f, 4)
+                                  Assert.Equal("rtmp://localhost:1/son/kanal", f.yayin)
                                   Bekle(Function() Not f.BackgroundWorker1.IsBusy)
                               End Sub)
     End Sub

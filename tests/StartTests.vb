@@ -2,16 +2,27 @@ Public Class StartTests
     <Fact>
     Public Sub BaslangicDegisenListeyiSunucudanGetirirVeFormuAcar()
         Dim sunucudaki As String() = File.ReadAllLines(New Uri(Sunucu & "guncel.dat").LocalPath)
-        File.WriteAllLines(YeniKlasor() & "/guncel.dat", sunucudaki.Select(Function(s) s.Replace("tv.dat 1", "tv.dat 0")))
-        Global.WindowsApplication1.My.MySettings.Default("server") = Sunucu
+        ' The server's radyo.dat is a pipe: its download lasts until the test writes into it.
+        Dim sunucuKlasoru As String = YeniKlasor()
+        For Each dosya As String In Directory.GetFiles(New Uri(Sunucu).LocalPath, "*.dat")
+            File.Copy(dosya, Path.GetFileName(dosya))
+        Next
+        File.Delete("radyo.dat")
+        Process.Start("mkfifo", "radyo.dat").WaitForExit()
+        File.WriteAllLines(YeniKlasor() & "/guncel.dat", sunucudaki.Select(Function(s) s.Replace("tv.dat 1", "tv.dat 0").Replace("radyo.dat 1", "radyo.dat 0")))
+        Global.WindowsApplication1.My.MySettings.Default("server") = New Uri(sunucuKlasoru & "/").AbsoluteUri
         Dim program As Task = Basla(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
         Dim f As Form1 = Nothing
         Dim son As Date = Now.AddSeconds(20)
-        Do Until Now > son OrElse (f IsNot Nothing AndAlso f.IsHandleCreated AndAlso CBool(f.Invoke(Function() Not f.Label3.Visible)))
+        Do Until Now > son OrElse (f IsNot Nothing AndAlso File.Exists("radyo.dat"))
             Try
                 f = Application.OpenForms.OfType(Of Form1).FirstOrDefault()
             Catch ex As InvalidOperationException
             End Try
+        Loop
+        Dim radyoBekleniyor As Boolean = f.Invoke(Function() f.Label3.Visible)
+        File.WriteAllBytes(sunucuKlasoru & "/radyo.dat", File.ReadAllBytes(New Uri(Sunucu & "radyo.dat").LocalPath))
+        Do Until Now > son OrElse CBool(f.Invoke(Function() Not f.Label3.Visible))
         Loop
         Dim menuler, secenekler, kanallar As IEnumerable(Of String)
         f.Invoke(Sub()
@@ -25,7 +36,8 @@ Public Class StartTests
         Assert.Equal({"TV", "RADYO", "FAVORİLER", "OYUNLAR"}, secenekler)
         Assert.Equal({"TRT 1", "Haber Sayfası", "Flash Kanal", "Show Tv"}, kanallar)
         Assert.Equal(sunucudaki, File.ReadAllLines("guncel.dat"))
-        Assert.Equal({"./guncel.dat", "./tv.dat"}, Directory.GetFiles(".").OrderBy(Function(d) d))
+        Assert.Equal({"./guncel.dat", "./radyo.dat", "./tv.dat"}, Directory.GetFiles(".").OrderBy(Function(d) d))
+        Assert.True(radyoBekleniyor)
     End Sub
 
     <Fact>
