@@ -5,11 +5,11 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Function bak(ByVal url2 As String)
+    Private Function bak(ByVal url As String)
         Dim sonuc As Object
         Dim istek As System.Net.WebRequest
         Dim yanit As System.Net.WebResponse
-        Dim adres As New Uri(url2)
+        Dim adres As New Uri(url)
         istek = System.Net.WebRequest.Create(adres)
         Try
             yanit = istek.GetResponse()
@@ -242,15 +242,15 @@ Partial Public Class Form1
                 End If
             Else
                 videortmp = True
-                Dim server As MatchCollection
-                Dim file As MatchCollection
-                server = Regex.Matches(yayinadres, "streamer=(.+?)(&|$)", RegexOptions.Singleline)
-                file = Regex.Matches(yayinadres, "file=(.+?)&", RegexOptions.Singleline)
-                If file.Count = 0 Then
-                    Dim nes As String() = yayinadres.Split("=")
-                    yayin = server(0).Groups(1).ToString + "/" + nes(nes.Length - 1).Trim
+                Dim streamer As MatchCollection
+                Dim dosya As MatchCollection
+                streamer = Regex.Matches(yayinadres, "streamer=(.+?)(&|$)", RegexOptions.Singleline)
+                dosya = Regex.Matches(yayinadres, "file=(.+?)&", RegexOptions.Singleline)
+                If dosya.Count = 0 Then
+                    Dim parcalar As String() = yayinadres.Split("=")
+                    yayin = streamer(0).Groups(1).ToString + "/" + parcalar(parcalar.Length - 1).Trim
                 Else
-                    yayin = server(0).Groups(1).ToString + "/" + file(0).Groups(1).ToString
+                    yayin = streamer(0).Groups(1).ToString + "/" + dosya(0).Groups(1).ToString
                 End If
                 If My.Settings.ykayit = "" Then
                     YayınKaydetmeDiziniToolStripMenuItem.PerformClick()
@@ -288,9 +288,9 @@ Partial Public Class Form1
         Dim url2 As String
         url2 = url
         Dim regx1 As MatchCollection
-        Dim gg As New System.Net.WebClient
+        Dim istemci As New System.Net.WebClient
         Dim icerik As String
-        icerik = gg.DownloadString(url2)
+        icerik = istemci.DownloadString(url2)
         regx1 = Regex.Matches(icerik, "Ref1=(.+?)Ref2", RegexOptions.Singleline)
         asx = regx1.Item(0).Groups.Item(1).ToString()
         Exit Function
@@ -371,17 +371,17 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub FavoriEkleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavoriSil.Click
+    Private Sub FavoridenSilToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FavoriSil.Click
         If ListView1.SelectedItems.Count > 0 Then
-            Dim kltem As New Collection
-            Dim kltem2 As New Collection
+            Dim adlar As New Collection
+            Dim adresler As New Collection
             For i = 0 To ListView1.Items.Count - 1
-                kltem.Add(ListView1.Items(i).Text)
+                adlar.Add(ListView1.Items(i).Text)
             Next
             For i = 0 To ListView2.Items.Count - 1
-                kltem2.Add(ListView2.Items(i).Text)
+                adresler.Add(ListView2.Items(i).Text)
             Next
-            If kltem.Count = 1 Then
+            If adlar.Count = 1 Then
                 File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\fav.dat")
                 fav = True
                 list.Getir("oyun.dat")
@@ -390,11 +390,11 @@ Partial Public Class Form1
                 Dim fs As New FileStream(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Tvm\fav.dat", FileMode.Create)
                 Dim sw As New StreamWriter(fs, System.Text.Encoding.GetEncoding(28599))
                 Dim sil As Integer = ListView1.SelectedIndices.Item(0)
-                For i = 1 To kltem.Count
+                For i = 1 To adlar.Count
                     If i - 1 = sil Then
                     Else
-                        sw.WriteLine(sifre.sifrele(kltem(i).ToString, "FAVORI_ANAHTARI"))
-                        sw.WriteLine(sifre.sifrele(kltem2(i).ToString, "FAVORI_ANAHTARI"))
+                        sw.WriteLine(sifre.sifrele(adlar(i).ToString, "FAVORI_ANAHTARI"))
+                        sw.WriteLine(sifre.sifrele(adresler(i).ToString, "FAVORI_ANAHTARI"))
                     End If
                 Next
                 sw.Close()
