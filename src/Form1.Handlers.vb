@@ -285,12 +285,10 @@ Partial Public Class Form1
     Private Function asx(ByVal url As String)
         On Error Resume Next
         asx = ""
-        Dim url2 As String
-        url2 = url
         Dim regx1 As MatchCollection
         Dim istemci As New System.Net.WebClient
         Dim icerik As String
-        icerik = istemci.DownloadString(url2)
+        icerik = istemci.DownloadString(url)
         regx1 = Regex.Matches(icerik, "Ref1=(.+?)Ref2", RegexOptions.Singleline)
         asx = regx1.Item(0).Groups.Item(1).ToString()
         Exit Function
@@ -305,11 +303,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim dosyaboyut As String
         If File.Exists(output) Then
             Dim dosya As New FileInfo(output)
-            dosyaboyut = CLng(dosya.Length / 1024).ToString("0,0", System.Globalization.CultureInfo.InvariantCulture) & " KB"
-            Label2.Text = dosyaboyut
+            Label2.Text = CLng(dosya.Length / 1024).ToString("0,0", System.Globalization.CultureInfo.InvariantCulture) & " KB"
         End If
 
     End Sub
@@ -418,7 +414,7 @@ Partial Public Class Form1
         Dim sayac As Integer = 1
         For Each it In upd
             If sayac = 0 Then
-                w.Write(Chr(13) + Chr(10))
+                w.Write(vbCrLf)
             End If
             w.Write(it.Trim)
             sayac = 0
@@ -472,7 +468,7 @@ Partial Public Class Form1
                 Dim lines As String
                 Try
                     For Each it As String In Directory.GetFiles(Application.StartupPath & "\", "*.dat", SearchOption.AllDirectories)
-                        If it.ToString.Contains("guncel") Then
+                        If it.Contains("guncel") Then
                         Else
                             File.Delete(it)
                         End If
@@ -498,7 +494,7 @@ Partial Public Class Form1
                                 Dim fs1 As New FileStream(hedef, FileMode.Append)
                                 Dim w As New StreamWriter(fs1, System.Text.Encoding.GetEncoding(28599))
                                 If sayac = 0 Then
-                                    w.Write(Chr(13) + Chr(10))
+                                    w.Write(vbCrLf)
                                 End If
                                 w.Write(lines)
                                 sayac = 0
@@ -530,7 +526,7 @@ Partial Public Class Form1
         Dim w As New StreamWriter(fs12, System.Text.Encoding.GetEncoding(28599))
         For Each it In klist
             If sayac = 0 Then
-                w.Write(Chr(13) + Chr(10))
+                w.Write(vbCrLf)
             End If
             w.Write(it)
             sayac = 0
