@@ -21,7 +21,8 @@ Public Class StartTests
             End Try
         Loop
         Dim radyoBekleniyor As Boolean = f.Invoke(Function() f.Label3.Visible)
-        File.WriteAllBytes(sunucuKlasoru & "/radyo.dat", File.ReadAllBytes(New Uri(Sunucu & "radyo.dat").LocalPath))
+        ' Mono refuses a second handle on the pipe in its own process, so another process writes it.
+        Process.Start("cp", String.Format("""{0}"" ""{1}""", New Uri(Sunucu & "radyo.dat").LocalPath, sunucuKlasoru & "/radyo.dat")).WaitForExit()
         Do Until Now > son OrElse CBool(f.Invoke(Function() Not f.Label3.Visible))
         Loop
         Dim menuler, secenekler, kanallar As IEnumerable(Of String)
